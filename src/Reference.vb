@@ -1300,3 +1300,105 @@ Public Class AddLottoCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub VerificaUserCompletedEventHandler(ByVal sender As Object, ByVal e As VerificaUserCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub MandaFileCompletedEventHandler(ByVal sender As Object, ByVal e As MandaFileCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetUserFileListCompletedEventHandler(ByVal sender As Object, ByVal e As GetUserFileListCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub DeleteUserFileCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteUserFileCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetUserFileCompletedEventHandler(ByVal sender As Object, ByVal e As GetUserFileCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetCommunityFileCompletedEventHandler(ByVal sender As Object, ByVal e As GetCommunityFileCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetUserFileStatusCompletedEventHandler(ByVal sender As Object, ByVal e As GetUserFileStatusCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub SetUserFileStatusCompletedEventHandler(ByVal sender As Object, ByVal e As SetUserFileStatusCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub EsisteUserFileCompletedEventHandler(ByVal sender As Object, ByVal e As EsisteUserFileCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetCommunityFileListCompletedEventHandler(ByVal sender As Object, ByVal e As GetCommunityFileListCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub CheckSoftwareCompletedEventHandler(ByVal sender As Object, ByVal e As CheckSoftwareCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetCombinazioniCompletedEventHandler(ByVal sender As Object, ByVal e As GetCombinazioniCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub AggiungiConcorsoCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub VeificaConcorsoCompletedEventHandler(ByVal sender As Object, ByVal e As VeificaConcorsoCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetCombinazioniIDCompletedEventHandler(ByVal sender As Object, ByVal e As GetCombinazioniIDCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetMRInfoAggCompletedEventHandler(ByVal sender As Object, ByVal e As GetMRInfoAggCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub RemoveMRInfoAggCompletedEventHandler(ByVal sender As Object, ByVal e As RemoveMRInfoAggCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetSTNCompletedEventHandler(ByVal sender As Object, ByVal e As GetSTNCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub RemcodeSTNCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetUXNCompletedEventHandler(ByVal sender As Object, ByVal e As GetUXNCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub AddSistemoneCompletedEventHandler(ByVal sender As Object, ByVal e As AddSistemoneCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListaSistemoniCompletedEventHandler(ByVal sender As Object, ByVal e As ListaSistemoniCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub ListaSchedineCompletedEventHandler(ByVal sender As Object, ByVal e As ListaSchedineCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub PrendiSchedinaCompletedEventHandler(ByVal sender As Object, ByVal e As PrendiSchedinaCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub InfoSistemoneCompletedEventHandler(ByVal sender As Object, ByVal e As InfoSistemoneCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetLastNewsCompletedEventHandler(ByVal sender As Object, ByVal e As GetLastNewsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub AggiungiPrevisioniCompletedEventHandler(ByVal sender As Object, ByVal e As AggiungiPrevisioniCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub InfoPrevisioniCompletedEventHandler(ByVal sender As Object, ByVal e As InfoPrevisioniCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub AggNowCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub AddSuperEnalottoCompletedEventHandler(ByVal sender As Object, ByVal e As AddSuperEnalottoCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub GetCombinazioniSECompletedEventHandler(ByVal sender As Object, ByVal e As GetCombinazioniSECompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub Add10eLottoCompletedEventHandler(ByVal sender As Object, ByVal e As Add10eLottoCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub AddLottoCompletedEventHandler(ByVal sender As Object, ByVal e As AddLottoCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+Public Delegate Sub Calcola10eLottoCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)

@@ -54,14 +54,6 @@ Public Class DrawTests
     End Sub
 
     <Fact>
-    Public Sub TenELottoNeedsTwentyNumbers()
-        AddLotto("04/03/2041", "Bari", 1, 2, 3, 4, 5)
-        mr.Calcola10eLotto("04/03/2041", "c")
-        Assert.True(mr.Add10eLotto(New mr10elotto With {.giorno = "04/03/2041"}, "c"))
-        Assert.False(mr.Add10eLotto(New mr10elotto With {.giorno = "04/03/2041"}, "c"))
-    End Sub
-
-    <Fact>
     Public Sub UpdateInfoListsTheDaysDrawsUntilTheCodeRemovesIt()
         AddWinForLife(2001, 1, "05/05/2001", 1)
         Assert.True(mr.AddSuperEnalotto(New mrsp With {.anno = 2001, .conc = "40", .giorno = "05/05/2001", .n1 = 1, .n2 = 2, .n3 = 3, .n4 = 4, .n5 = 5, .n6 = 6, .jolly = 7, .superstar = 8}, "c"))

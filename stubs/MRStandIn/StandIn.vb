@@ -1,6 +1,6 @@
 ' Stand-in for the MR web service, which can't be had here: a small working replacement that
 ' answers the SOAP 1.1 calls of the MR client (src/MR.vb) from data kept in memory while the
-' process runs, as shared/STANDIN.md describes. It does no sign-in: VerificaUser always answers KO.
+' process runs. It does no sign-in: VerificaUser always answers KO.
 
 ''' <summary>
 ''' Starts the stand-in on the address of the client's setting, or on the address given as the

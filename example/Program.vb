@@ -12,7 +12,7 @@ Module Program
         Console.WriteLine("Store sistema2.sis: " & mr.MandaFile("demo", "pw", "sistema2.sis", "7 8 9 10 11 12", "MR", "code"))
         Console.WriteLine("Files of demo:" & vbLf & mr.GetUserFileList("demo", "pw", "MR", "code"))
 
-        mr.AggiungiConcorso(2026, 1, "14/12/2026", 9, 1, 5, 9, 13, 17, 21, 24, 12, 16, 20, 3, 0, 0, 0, 0, 0, 0, 0, 0, 0)
+        mr.AggiungiConcorso(2026, 1, "14/12/2026", 9, 1, 5, 9, 13, 17, 8, 4, 12, 16, 20, 3, 0, 0, 0, 0, 0, 0, 0, 0, 0)
         mr.AggiungiConcorso(2026, 2, "14/12/2026", 10, 2, 6, 10, 14, 18, 19, 7, 11, 15, 4, 8, 0, 0, 0, 0, 0, 0, 0, 0, 0)
         Console.WriteLine("Win for Life draws from 2026/1:" & vbLf & mr.GetCombinazioni(1, 2026))
 
